@@ -162,7 +162,7 @@ Public Class frmRegistration
 
 					s = String.Format("?subject={0} {1}", _
 						My.Resources.Email_RequestAuthorisationCodeFor, _
-						Version())
+						Version)
 					b = "&body=" & My.Resources.Email_RequestCode & ": " & RequestKeyTextBox.Text
 					.StartInfo.FileName = String.Format( _
 						"mailto:{0}{1}{2}", _
