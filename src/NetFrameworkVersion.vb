@@ -176,9 +176,9 @@ Public Class NetFrameworkVersion
   End Function
 
   Private Shared Function extractVersion(ByVal directory As String) As String
-    ' Skips the backslash and the leading "v", so "...\Framework\v4.0.30319" yields "4.0.30319".
-    Dim index As Integer = directory.LastIndexOf("\") + 2
-    Return directory.Substring(index, directory.Length - index)
+    ' Takes the folder's own name without its leading "v", so "...\Framework\v4.0.30319" yields
+    ' "4.0.30319", whichever separator the listing put before it.
+    Return Path.GetFileName(directory).Substring(1)
   End Function
 
   Public Shared ReadOnly Property NetFrameworkInstallationPath() As String
