@@ -24,8 +24,7 @@ Namespace UtilCSharp
         Public Property SpokeThickness As Integer = 2
 
         Public Sub New()
-            SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or _
-                     ControlStyles.UserPaint Or ControlStyles.SupportsTransparentBackColor, True)
+            SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint, True)
             RotationSpeed = 80
         End Sub
 

@@ -42,18 +42,21 @@ Friend Module UI
     End Function
 
     Function TryFind(Of T As Form)(ByVal caption As String, ByVal timeoutMs As Integer) As T
-        Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
-        Do
-            Try
-                For Each f As Form In Application.OpenForms
-                    If TypeOf f Is T AndAlso f.Visible AndAlso (caption Is Nothing OrElse f.Text = caption) Then Return DirectCast(f, T)
-                Next
-            Catch ex As InvalidOperationException
-                ' The list changed while it was read; read it again.
-            End Try
-            Thread.Sleep(50)
-        Loop While sw.ElapsedMilliseconds < timeoutMs
-        Return Nothing
+        Dim found As T = Nothing
+        WaitUntil(Function()
+                      Try
+                          For Each f As Form In Application.OpenForms
+                              If TypeOf f Is T AndAlso f.Visible AndAlso (caption Is Nothing OrElse f.Text = caption) Then
+                                  found = DirectCast(f, T)
+                                  Return True
+                              End If
+                          Next
+                      Catch ex As InvalidOperationException
+                          ' The list changed while it was read; read it again.
+                      End Try
+                      Return False
+                  End Function, timeoutMs)
+        Return found
     End Function
 
     ''' <summary>Checks the condition every 100 ms until it holds; False if it never does in time.</summary>
@@ -126,11 +129,7 @@ Friend Module Links
 
     ''' <summary>Waits until the openable address was opened; it is then no longer openable.</summary>
     Function WasOpened(ByVal address As String) As Boolean
-        Dim sw As Diagnostics.Stopwatch = Diagnostics.Stopwatch.StartNew()
-        While Not IO.File.Exists(FileOf(address) & ".opened") AndAlso sw.ElapsedMilliseconds < 10000
-            Threading.Thread.Sleep(50)
-        End While
-        Dim opened As Boolean = IO.File.Exists(FileOf(address) & ".opened")
+        Dim opened As Boolean = WaitUntil(Function() IO.File.Exists(FileOf(address) & ".opened"), 10000)
         IO.File.Delete(FileOf(address))
         IO.File.Delete(FileOf(address) & ".opened")
         Return opened
