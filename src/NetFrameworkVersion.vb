@@ -118,7 +118,7 @@ Public Class NetFrameworkVersion
     Get
 
       ' Only a SecurityException becomes "Unknown", and the flags then stay False. Each read scans
-      ' again and appends to Versions again.
+      ' again and lists the folders in Versions anew.
       Try
         Return DetermineFrameworkVersion(NetFrameworkInstallationPath)
       Catch ex As System.Security.SecurityException
@@ -130,6 +130,7 @@ Public Class NetFrameworkVersion
 
   Private Function DetermineFrameworkVersion(ByVal installationPath As String) As String
     AllVersion = Directory.GetDirectories(installationPath, "v*")
+    _Versions.Clear()
 
     Dim output As String = String.Empty
 

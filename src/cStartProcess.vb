@@ -49,6 +49,7 @@ Public Class cStartProcess
     Dim md As ThreadStart
     md = New ThreadStart(AddressOf ShowProgressWindow)
     t = New Thread(md)
+    t.SetApartmentState(ApartmentState.STA)
     ' ShowDialog gives the progress window its own message loop on this second thread, so it stays
     ' responsive while frmMain is built.
     t.Start()

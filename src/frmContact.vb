@@ -108,7 +108,7 @@ Public Class frmContact
         Try
             Process.Start("http://" & WebAdress.ToString)
         Catch
-            MessageBox.Show(My.Resources.msgCouldNotStartEMailClient)
+            MessageBox.Show(My.Resources.UnableToOpenWeblink)
         End Try
     End Sub
 

@@ -19,10 +19,6 @@ Public Class frmWarranty
 
         If System.IO.File.Exists(strFilePath) Then
             rtfBox.LoadFile(strFilePath)
-        Else
-            ' Clear removes the text set in InitializeComponent, so a missing file leaves the box
-            ' empty.
-            rtfBox.Clear()
         End If
 
     End Sub

@@ -23,7 +23,7 @@ Public Class ContactTests
         OnUi(f, Sub() Raise(f.PictureBox1, "OnClick", EventArgs.Empty))
         Assert.True(WasOpened("http://" & My.Resources.frmContactWeblink))
         Later(f, Sub() Raise(f.PictureBox1, "OnClick", EventArgs.Empty))
-        Assert.Equal(My.Resources.msgCouldNotStartEMailClient, CloseMessageBox(""))
+        Assert.Equal(My.Resources.UnableToOpenWeblink, CloseMessageBox(""))
         OnUi(f, Sub() f.Close())
     End Sub
 

@@ -28,10 +28,10 @@ Public Class WarrantyTests
     End Sub
 
     <Fact>
-    Public Sub WithoutAFileTheBoxIsEmpty()
+    Public Sub WithoutAFileTheBoxKeepsItsDefaultText()
         File.Move(Path.Combine(Folder, "En.rtf"), Path.Combine(Folder, "En.rtf.away"))
         Try
-            Assert.Equal("", Shown("en-US"))
+            Assert.Equal(My.Resources.checkFontSize_3, Shown("en-US"))
         Finally
             File.Move(Path.Combine(Folder, "En.rtf.away"), Path.Combine(Folder, "En.rtf"))
         End Try
