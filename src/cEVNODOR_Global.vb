@@ -30,11 +30,7 @@ Public Class cEVNODOR_Global
   End Sub
 
   Public Shared Function ProductName() As String
-
-    Dim p As String
-    p = Application.ProductName
-
-    Return p
+    Return Application.ProductName
   End Function
 
   Public Shared Sub Msg_NoEmailClient()

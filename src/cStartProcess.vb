@@ -45,10 +45,7 @@ Public Class cStartProcess
     End If
 
     ProgressWindow = New frmProgressStart()
-    Dim t As Thread
-    Dim md As ThreadStart
-    md = New ThreadStart(AddressOf ShowProgressWindow)
-    t = New Thread(md)
+    Dim t As New Thread(AddressOf ShowProgressWindow)
     t.SetApartmentState(ApartmentState.STA)
     ' ShowDialog gives the progress window its own message loop on this second thread, so it stays
     ' responsive while frmMain is built.

@@ -59,7 +59,7 @@ Public Class frmContact
         body = "&body= "
         p = New Process()
         ' With address a@b and subject X this gives "mailto:a@b?subject= X&body= ".
-        p.StartInfo.FileName = "mailto:" + linkLabel_EMail_Technic.Text.ToString() + subject + body
+        p.StartInfo.FileName = "mailto:" + linkLabel_EMail_Technic.Text + subject + body
         ' The address is a mailto URI, not a program file, so it must go through the shell, which
         ' passes it to the default mail client.
         p.StartInfo.UseShellExecute = True
@@ -80,7 +80,7 @@ Public Class frmContact
         body = "&body= "
         p = New Process()
         ' Built the same way as the technic link: address, then subject, then body.
-        p.StartInfo.FileName = "mailto:" + LinkLabelEMailSales.Text.ToString() + subject + body
+        p.StartInfo.FileName = "mailto:" + LinkLabelEMailSales.Text + subject + body
         p.StartInfo.UseShellExecute = True
         p.StartInfo.RedirectStandardOutput = False
         p.Start()
@@ -106,7 +106,7 @@ Public Class frmContact
     ' ----------------------------------------------------------------------
     Private Sub VisitLink_Dalnono_website()
         Try
-            Process.Start("http://" & WebAdress.ToString)
+            Process.Start("http://" & WebAdress)
         Catch
             MessageBox.Show(My.Resources.UnableToOpenWeblink)
         End Try
