@@ -29,12 +29,12 @@ Namespace HDFrame
         End Sub
 
         Public Shared Sub SetValue(ByVal section As String, ByVal key As String, ByVal value As String)
-            Dim s As XElement = _Values.Elements("Section").FirstOrDefault(Function(x) CStr(x.@name) = section)
+            Dim s As XElement = _Values.Elements("Section").FirstOrDefault(Function(x) x.@name = section)
             If s Is Nothing Then
                 s = New XElement("Section", New XAttribute("name", section))
                 _Values.Add(s)
             End If
-            Dim v As XElement = s.Elements("Value").FirstOrDefault(Function(x) CStr(x.@key) = key)
+            Dim v As XElement = s.Elements("Value").FirstOrDefault(Function(x) x.@key = key)
             If v Is Nothing Then
                 s.Add(New XElement("Value", New XAttribute("key", key), value))
             Else
@@ -44,8 +44,8 @@ Namespace HDFrame
 
         ''' <summary>The value kept under section and key, or Nothing.</summary>
         Public Shared Function GetValue(ByVal section As String, ByVal key As String) As String
-            Return (From s In _Values.Elements("Section") Where CStr(s.@name) = section _
-                    From v In s.Elements("Value") Where CStr(v.@key) = key Select v.Value).FirstOrDefault()
+            Return (From s In _Values.Elements("Section") Where s.@name = section _
+                    From v In s.Elements("Value") Where v.@key = key Select v.Value).FirstOrDefault()
         End Function
 
         ''' <summary>Writes the values to the file that Load named.</summary>
